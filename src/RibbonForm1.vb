@@ -164,6 +164,22 @@ Public Class RibbonForm1
         End Try
     End Sub
     ''' <summary>
+    ''' Loads the day's answer page into qsshuju, enables the grade buttons of each slot that it
+    ''' holds and disables the others, reports in tz, and enables 重新获取 again.
+    ''' </summary>
+    Private Sub 开始()
+        qsshuju = GET_SITE_DATA("http://www.xw.example/dati/index.html", "http:/baidu.com", "*/*", "Mozilla/4.0 (compatible; MSIE 8.0; Windows NT 6.0)", True, New System.Net.CookieContainer())
+        If InStr(qsshuju, "点击收藏") > 0 Then 启用按钮1() Else 禁用按钮1()
+        If InStr(qsshuju, "19：30～20：30") > 0 Then 启用按钮2() Else 禁用按钮2()
+        If InStr(qsshuju, "21：00～22：00") > 0 Then 启用按钮3() Else 禁用按钮3()
+        If qsshuju Is Nothing Then
+            tz.Caption = "答案获取失败,请点击重新获取再试"
+        Else
+            tz.Caption = "今日答案获取成功,请选择答题时段和年级"
+        End If
+        SimpleButton1.Enabled = True
+    End Sub
+    ''' <summary>
     ''' Disables all 17 grade buttons on the 13:00~14:00 page; 启用按钮1 below is its exact inverse.
     ''' </summary>
     Private Sub 禁用按钮1()
