@@ -436,6 +436,79 @@ Public Class RibbonForm1
         thrirD.Start()
     End Sub
     ''' <summary>
+    ''' Fetches grade n's page of the slot's answer article (url2 & ".shtml" for grade 1, url2 & "_n.shtml"
+    ''' after it) with the page's buttons disabled, and shows its answers in WebBrowser1 under tou.Text.
+    ''' </summary>
+    Private Sub 年级答案(ByVal n As Integer)
+        Dim ym As String = pd
+        If ym = "1" Then 禁用按钮1()
+        If ym = "2" Then 禁用按钮2()
+        If ym = "3" Then 禁用按钮3()
+        url = url2 & IIf(n = 1, "", "_" & n) & ".shtml"
+        shuju = GET_SITE_DATA(url, "http:/baidu.com", "*/*", "Mozilla/4.0 (compatible; MSIE 8.0; Windows NT 6.0)", True, New System.Net.CookieContainer())
+        Dim da As String = GetString(shuju, "<!--答案开始-->", "<!--答案结束-->")
+        If da = "" Then
+            tz.Caption = "该年级的答案暂时没有,请稍后再试"
+        Else
+            WebBrowser1.DocumentText = tou.Text & da & "</body></html>"
+            WebBrowser1.Visible = True
+        End If
+        If ym = "1" Then 启用按钮1()
+        If ym = "2" Then 启用按钮2()
+        If ym = "3" Then 启用按钮3()
+    End Sub
+    Private Sub d小学1年级()
+        年级答案(1)
+    End Sub
+    Private Sub d小学2年级()
+        年级答案(2)
+    End Sub
+    Private Sub d小学3年级()
+        年级答案(3)
+    End Sub
+    Private Sub d小学4年级()
+        年级答案(4)
+    End Sub
+    Private Sub d小学5年级()
+        年级答案(5)
+    End Sub
+    Private Sub d小学6年级()
+        年级答案(6)
+    End Sub
+    Private Sub d小学7年级()
+        年级答案(7)
+    End Sub
+    Private Sub d小学8年级()
+        年级答案(8)
+    End Sub
+    Private Sub d小学9年级()
+        年级答案(9)
+    End Sub
+    Private Sub d小学10年级()
+        年级答案(10)
+    End Sub
+    Private Sub d小学11年级()
+        年级答案(11)
+    End Sub
+    Private Sub d小学12年级()
+        年级答案(12)
+    End Sub
+    Private Sub d小学13年级()
+        年级答案(13)
+    End Sub
+    Private Sub d小学14年级()
+        年级答案(14)
+    End Sub
+    Private Sub d小学15年级()
+        年级答案(15)
+    End Sub
+    Private Sub d小学16年级()
+        年级答案(16)
+    End Sub
+    Private Sub d小学17年级()
+        年级答案(17)
+    End Sub
+    ''' <summary>
     ''' Chooses the slice of qsshuju that belongs to the selected page, matched by its caption.
     ''' These captions must stay identical to the RibbonPage Text values in the designer, or no
     ''' branch runs and pd and url2 keep their old values.
