@@ -571,4 +571,10 @@ Public Class RibbonForm1
         Me.Size = New System.Drawing.Size(550, 678)
         PictureEdit1.Visible = False
     End Sub
+    ''' <summary>
+    ''' Alt+A in the answer view, which keeps keys from the form, does what 重新获取(&amp;A) does.
+    ''' </summary>
+    Private Sub WebBrowser1_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs)
+        If e.Alt And e.KeyCode = Keys.A Then SimpleButton1.PerformClick()
+    End Sub
 End Class
