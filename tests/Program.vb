@@ -81,6 +81,24 @@ Public Module Program
         Return form
     End Function
 
+    ''' <summary>
+    ''' Starts the site stand-in on the pages given (address, text, address, text …), shows the program,
+    ''' runs the check on it, and disposes both.
+    ''' </summary>
+    Public Sub Run(ByVal check As Action(Of RibbonForm1, Site), ByVal ParamArray pages As String())
+        Using site As New Site()
+            For i As Integer = 0 To pages.Length - 1 Step 2
+                site.Page(pages(i), pages(i + 1))
+            Next
+            Dim form = Start()
+            Try
+                check(form, site)
+            Finally
+                Finish()
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>Disposes the default forms without closing them, so that 淡出 never runs to its End.</summary>
     Public Sub Finish()
         MyProject.Forms.RibbonForm1 = Nothing

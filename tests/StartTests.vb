@@ -9,9 +9,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub OpensFadesInShowsTheTimeAndFadesOutOnClose()
-        Using New Site()
-            Dim form = Start()
-            Try
+        Run(Sub(form, site)
                 Assert.True(Wait(Function() form.Opacity = 1 AndAlso form.时间.Caption <> ""))
                 Assert.Matches("^当前时间是.*\d:\d\d:\d\d", form.时间.Caption)
                 Assert.True(form.TopMost)
@@ -20,18 +18,12 @@ Public Class StartTests
                 form.Close()
                 Assert.True(form.Visible)
                 Assert.True(form.淡出.Enabled)
-            Finally
-                Finish()
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub AnnouncementPopsUpWithItsLinesAndClosesOnAClick()
-        Using site As New Site()
-            site.Page(Announcement, "答题精灵弹出消息提示[1]答题精灵弹出消息内容[第一行AAA第二&nbsp;行]")
-            Dim form = Start()
-            Try
+        Run(Sub(form, site)
                 Dim popup = MyProject.Forms.RibbonForm2
                 Assert.True(Wait(Function() popup.Opacity = 1 AndAlso popup.TopMost))
                 Assert.Equal("第一行" & vbCrLf & "第二 行", popup.tz.Text)
@@ -39,40 +31,25 @@ Public Class StartTests
                 Click(popup.LabelControl2)
                 Assert.True(Wait(Function() popup.IsDisposed))
                 Assert.True(form.置顶.Enabled)
-            Finally
-                Finish()
-            End Try
-        End Using
+            End Sub, Announcement, "答题精灵弹出消息提示[1]答题精灵弹出消息内容[第一行AAA第二&nbsp;行]")
     End Sub
 
     <Fact>
     Public Sub NoPopupUnlessTheMarkerSaysOne()
-        Using site As New Site()
-            site.Page(Announcement, "答题精灵弹出消息提示[0]答题精灵弹出消息内容[内容]")
-            Dim form = Start()
-            Try
+        Run(Sub(form, site)
                 Assert.False(MyProject.Forms.RibbonForm2.Visible)
                 Assert.True(form.置顶.Enabled)
-            Finally
-                Finish()
-            End Try
-        End Using
+            End Sub, Announcement, "答题精灵弹出消息提示[0]答题精灵弹出消息内容[内容]")
     End Sub
 
     <Fact>
     Public Sub EnablesTheSlotsOfTheDaysPageAndReports()
-        Using site As New Site()
-            site.Page(DayList, Day)
-            Dim form = Start()
-            Try
+        Run(Sub(form, site)
                 Assert.True(form.小学一年级.Enabled)
                 Assert.True(form.a大学毕业.Enabled)
                 Assert.False(form.s小学一年级.Enabled)
                 Assert.Equal("今日答案获取成功,请选择答题时段和年级", form.tz.Caption)
-            Finally
-                Finish()
-            End Try
-        End Using
+            End Sub, DayList, Day)
     End Sub
 
     <Fact>
