@@ -436,8 +436,9 @@ Public Class RibbonForm1
         thrirD.Start()
     End Sub
     ''' <summary>
-    ''' Fetches grade n's page of the slot's answer article (url2 & ".shtml" for grade 1, url2 & "_n.shtml"
-    ''' after it) with the page's buttons disabled, and shows its answers in WebBrowser1 under tou.Text.
+    ''' Fetches grade n's page of the slot's answer article (url2 with ".shtml" for grade 1, with
+    ''' "_n.shtml" for the grades after it) while the page's buttons are disabled, and shows its
+    ''' answers in WebBrowser1 under tou.Text.
     ''' </summary>
     Private Sub 年级答案(ByVal n As Integer)
         Dim ym As String = pd
@@ -572,7 +573,7 @@ Public Class RibbonForm1
         PictureEdit1.Visible = False
     End Sub
     ''' <summary>
-    ''' Alt+A in the answer view, which keeps keys from the form, does what 重新获取(&amp;A) does.
+    ''' Alt+A in the answer view, which keeps keys from the form, does what the 重新获取 button does.
     ''' </summary>
     Private Sub WebBrowser1_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs)
         If e.Alt And e.KeyCode = Keys.A Then SimpleButton1.PerformClick()
