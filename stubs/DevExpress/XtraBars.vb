@@ -64,7 +64,7 @@ Namespace DevExpress.XtraBars
             End SyncLock
         End Sub
 
-        ''' <summary>Worker threads set Caption and Enabled too, so their views change on their own thread.</summary>
+        ''' <summary>Worker threads set Caption and Enabled too, so a view is changed on the thread that made it.</summary>
         Private Sub UpdateViews()
             SyncLock Views
                 For Each view In Views
