@@ -555,10 +555,12 @@ Public Class RibbonForm1
         Me.Opacity = tm / 100
     End Sub
     ''' <summary>
-    ''' Closing is always cancelled here, so the fade-out's End is the form's only way out.
+    ''' Closing is always cancelled here, so the fade-out's End is the form's only way out. A fade-in
+    ''' still running is stopped, or the two timers would hold tm between 0 and 100.
     ''' </summary>
     Private Sub RibbonForm1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = True
+        淡入.Enabled = False
         淡出.Enabled = True
     End Sub
     Private Sub ts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts.Click

@@ -1,17 +1,19 @@
 ''' <summary>
 ''' Fades a topmost notice in and out with two 10 ms timers sharing the counter tm; clicking either
-''' label starts the fade-out, which closes the form at zero.
+''' label stops the fade-in and starts the fade-out, which closes the form at zero.
 ''' </summary>
 Public Class RibbonForm2
     
     Private Sub LabelControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelControl1.Click
 
+        淡入.Enabled = False
         淡出.Enabled = True
 
     End Sub
 
     Private Sub LabelControl2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelControl2.Click
 
+        淡入.Enabled = False
         淡出.Enabled = True
     End Sub
 

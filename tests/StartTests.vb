@@ -31,6 +31,10 @@ Public Class StartTests
                 Click(popup.LabelControl2)
                 Assert.True(Wait(Function() popup.IsDisposed))
                 Assert.True(form.置顶.Enabled)
+                Dim fading = MyProject.Forms.RibbonForm2
+                fading.Show()
+                Click(fading.LabelControl1)
+                Assert.True(Wait(Function() fading.IsDisposed))
             End Sub, Announcement, "答题精灵弹出消息提示[1]答题精灵弹出消息内容[第一行AAA第二&nbsp;行]")
     End Sub
 
