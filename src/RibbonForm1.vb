@@ -54,17 +54,18 @@ Public Class RibbonForm1
             httpWReq.KeepAlive = KeepAlive_Post
             httpWReq.CookieContainer = CookieContainer_Post
 
-            Dim httpWResp As Net.HttpWebResponse = DirectCast(httpWReq.GetResponse(), Net.HttpWebResponse)
+            Using httpWResp As Net.HttpWebResponse = DirectCast(httpWReq.GetResponse(), Net.HttpWebResponse)
 
-            Dim strmsr As System.IO.StreamReader
-            ' The body is decoded with the system's ANSI code page (Encoding.Default), whatever
-            ' charset the server declares.
-            strmsr = New System.IO.StreamReader(httpWResp.GetResponseStream, System.Text.Encoding.Default)
-            Dim html As String = strmsr.ReadToEnd
+                Dim strmsr As System.IO.StreamReader
+                ' The body is decoded with the system's ANSI code page (Encoding.Default), whatever
+                ' charset the server declares.
+                strmsr = New System.IO.StreamReader(httpWResp.GetResponseStream, System.Text.Encoding.Default)
+                Dim html As String = strmsr.ReadToEnd
 
 
-            httpWResp.Close()
-            Return html
+                httpWResp.Close()
+                Return html
+            End Using
         Catch
         End Try
     End Function
@@ -101,11 +102,12 @@ Public Class RibbonForm1
             httpWReq.KeepAlive = KeepAlive_Post
             httpWReq.CookieContainer = CookieContainer_Post
 
-            Dim httpWResp As Net.WebResponse = httpWReq.GetResponse()
+            Using httpWResp As Net.WebResponse = httpWReq.GetResponse()
 
-            Dim Bit As New Bitmap(httpWResp.GetResponseStream)
-            httpWResp.Close()
-            Return Bit
+                Dim Bit As New Bitmap(httpWResp.GetResponseStream)
+                httpWResp.Close()
+                Return Bit
+            End Using
         Catch ex As Exception
         End Try
     End Function
