@@ -26,7 +26,7 @@ Public Class RibbonForm2
     ''' <summary>
     ''' Each tick adds 10 to tm, raising opacity by 0.1, so fading in takes about ten ticks.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 淡入.Tick
+    Private Sub 淡入_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 淡入.Tick
         If tm = 100 Then
             淡入.Enabled = False
             tm = 100
@@ -35,7 +35,7 @@ Public Class RibbonForm2
         Me.Opacity = tm / 100
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 淡出.Tick
+    Private Sub 淡出_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 淡出.Tick
 
         ' Counts tm down from wherever fade-in left it; zero triggers the close.
         If tm = 0 Then
