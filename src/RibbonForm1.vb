@@ -543,7 +543,7 @@ Public Class RibbonForm1
     ''' Form.Opacity caps the resulting 1.1 at 1.
     ''' </summary>
     Private Sub 淡入_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 淡入.Tick
-        If tm = 100 Then 淡入.Enabled = False : tm = 100
+        If tm = 100 Then 淡入.Enabled = False
         tm += 10
         Me.Opacity = tm / 100
     End Sub

@@ -29,7 +29,6 @@ Public Class RibbonForm2
     Private Sub 淡入_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 淡入.Tick
         If tm = 100 Then
             淡入.Enabled = False
-            tm = 100
         End If
         tm = tm + 10
         Me.Opacity = tm / 100
