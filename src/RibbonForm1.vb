@@ -159,8 +159,8 @@ Public Class RibbonForm1
                 ts.Text = "现在正是21:00~22:00答题时间,祝你好运！"
             End If
             ' 开始 runs on its own thread so that the Load handler returns without waiting for it.
-            Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf 开始)
-            thrirD.Start()
+            Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf 开始)
+            thread.Start()
             NotifyIcon1.Visible = False
         Catch ex As Exception
         End Try
@@ -323,8 +323,8 @@ Public Class RibbonForm1
         ' The button is disabled before the thread starts, so repeated clicks cannot launch a
         ' second 开始 run until something re-enables it.
         SimpleButton1.Enabled = False
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf 开始)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf 开始)
+        thread.Start()
     End Sub
     Private Sub BarButtonItem7_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
 
@@ -338,104 +338,104 @@ Public Class RibbonForm1
     Private Sub 小学一年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 小学一年级.ItemClick, a小学一年级.ItemClick, s小学一年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学1年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学1年级)
+        thread.Start()
     End Sub
     Private Sub 小学二年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 小学二年级.ItemClick, a小学二年级.ItemClick, s小学二年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学2年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学2年级)
+        thread.Start()
     End Sub
     Private Sub 小学三年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 小学三年级.ItemClick, a小学三年级.ItemClick, s小学三年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学3年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学3年级)
+        thread.Start()
     End Sub
     Private Sub 小学四年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 小学四年级.ItemClick, a小学四年级.ItemClick, s小学四年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学4年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学4年级)
+        thread.Start()
     End Sub
     Private Sub 小学五年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 小学五年级.ItemClick, a小学五年级.ItemClick, s小学五年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学5年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学5年级)
+        thread.Start()
     End Sub
     Private Sub 小学六年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 小学六年级.ItemClick, a小学六年级.ItemClick, s小学六年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学6年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学6年级)
+        thread.Start()
     End Sub
     Private Sub 初中一年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 初中一年级.ItemClick, a初中一年级.ItemClick, s初中一年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学7年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学7年级)
+        thread.Start()
     End Sub
     Private Sub 初中二年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 初中二年级.ItemClick, a初中二年级.ItemClick, s初中二年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学8年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学8年级)
+        thread.Start()
     End Sub
     Private Sub 初中三年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 初中三年级.ItemClick, a初中三年级.ItemClick, s初中三年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学9年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学9年级)
+        thread.Start()
     End Sub
     Private Sub 大学一年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 大学一年级.ItemClick, a大学一年级.ItemClick, s大学一年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学13年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学13年级)
+        thread.Start()
     End Sub
     Private Sub 大学二年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 大学二年级.ItemClick, a大学二年级.ItemClick, s大学二年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学14年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学14年级)
+        thread.Start()
     End Sub
     Private Sub 大学三年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 大学三年级.ItemClick, a大学三年级.ItemClick, s大学三年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学15年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学15年级)
+        thread.Start()
     End Sub
     Private Sub 大学四年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 大学四年级.ItemClick, a大学四年级.ItemClick, s大学四年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学16年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学16年级)
+        thread.Start()
     End Sub
     Private Sub 大学毕业_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 大学毕业.ItemClick, a大学毕业.ItemClick, s大学毕业.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学17年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学17年级)
+        thread.Start()
     End Sub
     Private Sub 高中一年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 高中一年级.ItemClick, a高中一年级.ItemClick, s高中一年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学10年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学10年级)
+        thread.Start()
     End Sub
     Private Sub 高中二年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 高中二年级.ItemClick, a高中二年级.ItemClick, s高中二年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学11年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学11年级)
+        thread.Start()
     End Sub
     Private Sub 高中三年级_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles 高中三年级.ItemClick, a高中三年级.ItemClick, s高中三年级.ItemClick
         Me.Size = New System.Drawing.Size(315, 678)
         PictureEdit1.Visible = True
-        Dim thrirD As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学12年级)
-        thrirD.Start()
+        Dim thread As System.Threading.Thread = New System.Threading.Thread(AddressOf d小学12年级)
+        thread.Start()
     End Sub
     ''' <summary>
     ''' Fetches grade n's page of the slot's answer article (url2 with ".shtml" for grade 1, with
