@@ -1,4 +1,4 @@
-''' <summary>Jobs 4 to 7: a slot and a grade, the answers shown, the full window back, and Alt+A.</summary>
+''' <summary>A slot and a grade, the answers shown, the full window back, and Alt+A.</summary>
 Public Class AnswerTests
     Private Const Grade As String = "<html><!--答案开始--><p>1. A</p><!--答案结束--></html>"
 

@@ -1,6 +1,6 @@
 Imports System.Drawing
 
-''' <summary>Job 9: the public calls of RibbonForm1.</summary>
+''' <summary>The public calls of RibbonForm1.</summary>
 Public Class PublicCallsTests
     <Fact>
     Public Sub GetStringTakesTheTextBetweenTwoMarkers()

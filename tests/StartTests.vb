@@ -1,6 +1,6 @@
 Imports 小CQQ炫舞学堂答案获取精灵.My
 
-''' <summary>Jobs 1, 2, 3 and 8: the start, the announcement, the day's answer list and the close.</summary>
+''' <summary>The start, the announcement, the day's answer list and the close.</summary>
 Public Class StartTests
     Public Const Announcement As String = "blog.example/item/e848e4de3e08940b485403d0.html"
     Public Const DayList As String = "www.xw.example/dati/index.html"
