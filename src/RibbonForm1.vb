@@ -63,7 +63,6 @@ Public Class RibbonForm1
                 Dim html As String = strmsr.ReadToEnd
 
 
-                httpWResp.Close()
                 Return html
             End Using
         Catch
@@ -105,7 +104,6 @@ Public Class RibbonForm1
             Using httpWResp As Net.WebResponse = httpWReq.GetResponse()
 
                 Dim Bit As New Bitmap(httpWResp.GetResponseStream)
-                httpWResp.Close()
                 Return Bit
             End Using
         Catch ex As Exception
